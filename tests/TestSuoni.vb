@@ -1,4 +1,4 @@
-' Sotto Mono, WinForms usato da più thread insieme non apre il display: i test girano uno alla volta.
+' Sotto Mono, WinForms in test paralleli a volte non apre il display o fa cadere il runtime: uno alla volta.
 <Assembly: Xunit.v3.Parallelization(Mode:=Xunit.Sdk.ParallelMode.None)>
 
 Public Class TestSuoni
