@@ -1,7 +1,9 @@
-' Sotto Mono, WinForms in test paralleli a volte non apre il display o fa cadere il runtime: uno alla volta.
-<Assembly: Xunit.v3.Parallelization(Mode:=Xunit.Sdk.ParallelMode.None)>
-
 Public Class TestSuoni
+    ' Lo scheduler dei Timer di Mono nasce qui: se nascesse all'uscita del runner, Mono cadrebbe.
+    Shared Sub New()
+        Task.Delay(1)
+    End Sub
+
     ' Con i file spediti, i tre suoni partono senza eccezioni:
     <Fact>
     Public Sub ISuoniPartono()
